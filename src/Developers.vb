@@ -1,0 +1,3 @@
+Public Class Developers
+
+End Class

@@ -1,0 +1,3 @@
+Public Class error1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class guide
+
+End Class
