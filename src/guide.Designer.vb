@@ -30,9 +30,9 @@ Partial Class guide
         Me.Label1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Label1.Location = New System.Drawing.Point(0, 0)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(400, 110)
+        Me.Label1.Size = New System.Drawing.Size(420, 110)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "Key in a number, choose + - X or /, key in the second" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "number and press = : the sum goes to the history." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "C clears all, CE the display, ← the last digit." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "±, √, x² and 1/x work on the number shown."
+        Me.Label1.Text = "Key in a number, choose + - X or /, key in the second" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "number and press =. Each sum goes to the history, which Clear History empties." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "C clears all, CE the display, ← the last digit." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "±, √, x² and 1/x work on the number shown."
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'guide
@@ -40,7 +40,7 @@ Partial Class guide
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ActiveCaption
-        Me.ClientSize = New System.Drawing.Size(400, 110)
+        Me.ClientSize = New System.Drawing.Size(420, 110)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False

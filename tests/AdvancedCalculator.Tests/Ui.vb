@@ -31,6 +31,15 @@ Module Ui
         If Failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 
+    ''' <summary>Clicks Window's keys by their texts, in order.</summary>
+    Sub Press(ByVal Window As Main, ByVal ParamArray Keys() As String)
+        For Each Key In Keys
+            For Each Control As Control In Window.Controls
+                If TypeOf Control Is Button AndAlso Control.Text = Key Then CType(Control, Button).PerformClick()
+            Next
+        Next
+    End Sub
+
     ''' <summary>Throws the old default Main away and shows a new one, so that its Load runs again.</summary>
     Function NewMain() As Main
         MyProject.Forms.Main = Nothing
