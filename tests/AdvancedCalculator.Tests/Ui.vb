@@ -48,16 +48,18 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs Body and closes the first window titled Title that opens meanwhile (a MessageBox or a
-    ''' dialog blocks until closed); tells whether one opened.
+    ''' Runs Body and, when a window titled Title opens meanwhile (a MessageBox or a dialog blocks
+    ''' until closed), hands it to Inside and closes it; tells whether one opened.
     ''' </summary>
-    Function Closes(ByVal Title As String, ByVal Body As Action) As Boolean
+    Function Closes(ByVal Title As String, ByVal Body As Action, Optional ByVal Inside As Action(Of Form) = Nothing) As Boolean
         Dim Seen As Boolean = False
         Dim Watch As New Timer With {.Interval = 100}
         AddHandler Watch.Tick, Sub()
                                    For Each Window As Form In Application.OpenForms
                                        If Window.Visible AndAlso Window.Text = Title Then
+                                           Watch.Stop()
                                            Seen = True
+                                           If Inside IsNot Nothing Then Inside(Window)
                                            Window.Close()
                                            Exit For
                                        End If
