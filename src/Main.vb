@@ -6,6 +6,15 @@ Public Class Main
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Themes_Selector()
+        ' The vendor's site holds the newest version number, such as 2.1.0.0, beside its download page.
+        If My.Settings.Startup_Update_Check = "Yes" Then
+            Try
+                Dim Newest As New Version(New System.Net.WebClient().DownloadString("http://software-vendor.example/advanced-calculator/version.txt").Trim())
+                If Newest > My.Application.Info.Version Then Version_Available.Show(Me)
+            Catch ex As Exception
+                error1.Show(Me)
+            End Try
+        End If
     End Sub
 
     Private Sub Digit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click
