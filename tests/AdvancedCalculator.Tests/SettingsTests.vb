@@ -26,9 +26,9 @@ Public Class SettingsTests
     <Fact>
     Public Sub SavedNopeIsStoredAndCheckedWhenTheWindowOpensAgain()
         Ui.Run(Sub()
+                   Dim Window = Ui.NewMain()
                    MySettings.Default.Startup_Update_Check = "Yes"
                    MyProject.Forms.Settings = Nothing
-                   Dim Window = Ui.NewMain()
                    Dim Noticed As Boolean
                    Ui.Closes("Settings", Sub() Ui.Press(Window, "Settings"),
                              Sub(Dialog)
@@ -50,10 +50,10 @@ Public Class SettingsTests
     <Fact>
     Public Sub SaveWithNothingCheckedStoresNothingAndShowsNoNotice()
         Ui.Run(Sub()
+                   Dim Window = Ui.NewMain()
                    MySettings.Default.Startup_Update_Check = "Maybe"
                    MySettings.Default.Theme = "Plain"
                    MyProject.Forms.Settings = Nothing
-                   Dim Window = Ui.NewMain()
                    Dim Noticed As Boolean = True
                    Ui.Closes("Settings", Sub() Ui.Press(Window, "Settings"),
                              Sub(Dialog)

@@ -2,11 +2,13 @@
 
 Public Class StartTests
     <Fact>
-    Public Sub StartShowsTheSplashScreenThenMain()
+    Public Sub StartShowsTheSplashScreenThenMainAndExitSavesTheSettings()
         Dim Texts As String = Nothing
         Dim MainShown As Boolean = False
         Ui.Run(Sub()
                    MyProject.Forms.Main = Nothing
+                   MySettings.Default.Theme = "Plain"
+                   MySettings.Default.Save()
                    Dim App = MyProject.Application
                    Dim Watch As New Timer With {.Interval = 50}
                    AddHandler Watch.Tick, Sub()
@@ -16,12 +18,16 @@ Public Class StartTests
                                               ElseIf MyProject.Forms.Main.Visible Then
                                                   MainShown = True
                                                   Watch.Stop()
+                                                  ' A choice made while the program runs, which only the save at exit stores.
+                                                  MySettings.Default.Theme = "Nano"
                                                   MyProject.Forms.Main.Close()
                                               End If
                                           End Sub
                    Watch.Start()
                    App.Run(New String() {})
+                   MySettings.Default.Reload()
                End Sub)
+        Assert.Equal("Nano", MySettings.Default.Theme)
         Assert.Equal("Advanced Calculator|Version 2.0.0.2|You are now allowed to copy any part of this program.", Texts)
         Assert.True(MainShown)
     End Sub

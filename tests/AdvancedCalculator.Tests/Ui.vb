@@ -14,6 +14,11 @@ Module Ui
         Thread.IsBackground = True
         Thread.SetApartmentState(System.Threading.ApartmentState.STA)
         Thread.Start()
+        ' No test reaches the vendor: the update check is off unless a test turns it on, and any request
+        ' goes to this machine. My.Settings is first read on the UI thread, as in the program, so that
+        ' its save at exit hangs on that thread's My.Application.
+        System.Net.WebRequest.DefaultWebProxy = New System.Net.WebProxy("127.0.0.1", 9)
+        Work.Add(Sub() MySettings.Default.Startup_Update_Check = "No")
     End Sub
 
     Sub Run(ByVal Body As Action)

@@ -30,6 +30,7 @@ Public Class UpdateCheckTests
         MyProject.Forms.Version_Available = Nothing
         MyProject.Forms.error1 = Nothing
         Ui.NewMain()
+        MySettings.Default.Startup_Update_Check = "No"
         Listener.Close()
         Return Asked
     End Function
